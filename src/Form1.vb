@@ -25,6 +25,12 @@ Public Class Form1
         xy = False
     End Sub
 
+    Private Sub Panel2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseDown
+        xy = True 'تتحقق من ضغط زر الفأرة'
+        x1 = e.X 'تحدد موضع الفأرة أفقيا'
+        y1 = e.Y 'تحدد موضع الفأرة عموديا'
+    End Sub
+
     Private Sub Panel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove
         If xy = True Then 'في حالة الضغط على الفأرة'
             Panel2.Left = Panel2.Left + e.X - x1 'تتغير القيمة الأفقية للقطعة التي يتم النقر عليها'
