@@ -6,16 +6,15 @@ Public Class FormTests
         GetType(Control).GetMethod("OnMouse" & what, Hidden).Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
-    Private Shared Sub AssertDragged(ByVal name As String)
-        Using form As New فبثا.Form1()
-            Dim piece As Control = form.Controls(name)
-            Dim left As Integer = piece.Left, top As Integer = piece.Top
-            Mouse(piece, "Down", 10, 10)
-            Mouse(piece, "Move", 15, 17)
-            Mouse(piece, "Up", 15, 17)
-            Assert.Equal(left + 5, piece.Left)
-            Assert.Equal(top + 7, piece.Top)
-        End Using
+    ' Presses the piece at (x, y), moves the mouse by (5, 7), releases it, and checks the piece followed.
+    Private Shared Sub AssertDragged(ByVal form As Form, ByVal name As String, ByVal x As Integer, ByVal y As Integer)
+        Dim piece As Control = form.Controls(name)
+        Dim left As Integer = piece.Left, top As Integer = piece.Top
+        Mouse(piece, "Down", x, y)
+        Mouse(piece, "Move", x + 5, y + 7)
+        Mouse(piece, "Up", x + 5, y + 7)
+        Assert.Equal(left + 5, piece.Left)
+        Assert.Equal(top + 7, piece.Top)
     End Sub
 
     <Fact>
@@ -31,21 +30,26 @@ Public Class FormTests
 
     <Fact>
     Public Sub DraggingPanel1MovesItByTheMouseOffset()
-        AssertDragged("Panel1")
+        Using form As New فبثا.Form1()
+            AssertDragged(form, "Panel1", 10, 10)
+        End Using
     End Sub
 
     <Fact>
     Public Sub DraggingPanel2MovesItByTheMouseOffset()
-        AssertDragged("Panel2")
+        Using form As New فبثا.Form1()
+            AssertDragged(form, "Panel2", 10, 10)
+            ' The pieces share the grab point: after Panel1 is dragged from another one, Panel2 still moves by its own.
+            AssertDragged(form, "Panel1", 40, 40)
+            AssertDragged(form, "Panel2", 10, 10)
+        End Using
     End Sub
 
     <Fact>
     Public Sub MoveAfterMouseUpLeavesThePieceWhereItWasReleased()
         Using form As New فبثا.Form1()
+            AssertDragged(form, "Panel1", 10, 10)
             Dim piece As Control = form.Controls("Panel1")
-            Mouse(piece, "Down", 10, 10)
-            Mouse(piece, "Move", 15, 17)
-            Mouse(piece, "Up", 15, 17)
             Dim left As Integer = piece.Left, top As Integer = piece.Top
             Mouse(piece, "Move", 40, 40)
             Assert.Equal(left, piece.Left)
